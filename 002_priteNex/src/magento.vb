@@ -167,4 +167,25 @@ Public Class magento
     Public Function getorder(msite As String, mstate As String, user As String, key As String, orderid As String) As ecommerce.record
         Return Nothing
     End Function
+    Public Function updateshipping(msite As String, mstate As String, user As String, key As String, orderid As String, tracking As String, carrier As String, method As String)
+        Dim service As New magentoweb.MagentoService
+        service.Url = msite & "/api/v2_soap/"
+        service.AllowAutoRedirect = True
+        Application.DoEvents()
+        Dim SessionID As String
+        Try
+            SessionID = service.login(user, key)  'login with our account
+        Catch ex As Exception
+            logit("Magento:" & ex.Message)
+            Throw New Exception("Authentication Failed")
+        End Try
+
+        ' No item lines: Magento ships every item still to ship. Its carrier codes are lower case
+        ' (ups, usps, fedex, dhl, custom); the method is the title shown with the tracking number.
+        Dim noitems(-1) As orderItemIdQty
+        Dim shipmentid As String = service.salesOrderShipmentCreate(SessionID, orderid, noitems, "", 0, 0)
+        service.salesOrderShipmentAddTrack(SessionID, shipmentid, carrier.ToLower, method, tracking)
+        service.endSession(SessionID)
+        Return shipmentid
+    End Function
 End Class
