@@ -65,7 +65,7 @@ Public Class dlgimportoldsettings
         ' Only folders starting with "panda" and version subfolders starting with "1.0" are
         ' searched.
         Dim aryDirs As IO.DirectoryInfo() = di.GetDirectories("panda*")
-        For Each dir In aryDirs
+        For Each dir As Object In aryDirs
             match += path & dir.Name
 
             Dim aryDir As IO.DirectoryInfo() = dir.GetDirectories("1.0*")

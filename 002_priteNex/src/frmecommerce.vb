@@ -1,0 +1,3 @@
+Public Class frmecommerce
+
+End Class
