@@ -329,7 +329,7 @@ Module modMain
             csv.Close()
             csv.Dispose()
             ' The first line is the header. Every later line becomes a row.
-            Dim lines() As String = fil.Split(vbCrLf)
+            Dim lines() As String = fil.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
 
             Dim dtr As DataRow
             Dim mybdt As New DataTable
