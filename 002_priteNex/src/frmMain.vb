@@ -204,7 +204,7 @@ Public Class frmMain
     Friend Sub importfile(path As String)
         Dim dt As DataTable = ReadCSV(path)
         If dt Is Nothing Then Exit Sub
-        Dim col = Function(r As DataRow, name As String) IIf(name <> "" AndAlso dt.Columns.Contains(name), r(name).ToString.Trim, "").ToString
+        Dim col = Function(r As DataRow, name As String) If(name <> "" AndAlso dt.Columns.Contains(name), r(name).ToString.Trim, "")
         Dim rows As New JArray
         For Each r As DataRow In dt.Rows
             Dim req As JObject = JObject.Parse(getRatesRequestJSON())

@@ -6,13 +6,37 @@ Public Module Session
     Public Function Main() As frmMain
         UI.Run(Sub()
                    If myapp IsNot Nothing AndAlso Not myapp.IsDisposed AndAlso myapp.Visible Then Exit Sub
-                   Global.priteNex.My.MySettings.Default.username = "shipper"
-                   Global.priteNex.My.MySettings.Default.password = "ship123"
                    Dim f As New LoginForm1
                    f.Show()
+                   f.UsernameTextBox.Text = "shipper"
+                   f.PasswordTextBox.Text = "ship123"
                    f.OK.PerformClick()
                End Sub)
         Assert.True(myapp IsNot Nothing AndAlso myapp.Visible, "login to the Panda stand-in failed: " & String.Join(" | ", UI.Messages))
         Return myapp
     End Function
 End Module
+
+Public Module RunFolder
+    ''' <summary>A file of the stand-in server's run folder (stubs/servers/start.sh).</summary>
+    Public Function RunFile(name As String) As String
+        Return IO.Path.Combine(If(Environment.GetEnvironmentVariable("STUBS_RUN_DIR"), "/tmp/stubs-run"), name)
+    End Function
+
+    ''' <summary>What the port-9100 label printer stand-in has received.</summary>
+    Public Function PrinterText() As String
+        Return If(IO.File.Exists(RunFile("printer.out")), IO.File.ReadAllText(RunFile("printer.out")), "")
+    End Function
+End Module
+
+Namespace My
+    ''' <summary>My.Settings in tests: the program's settings, as its own code reads them.</summary>
+    <HideModuleName>
+    Friend Module ProgramSettings
+        Friend ReadOnly Property Settings As Global.priteNex.My.MySettings
+            Get
+                Return Global.priteNex.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
