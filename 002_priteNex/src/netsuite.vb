@@ -1123,7 +1123,7 @@ liatr:
                 ' Both text boxes are converted implicitly. Empty or non-numeric text throws here,
                 ' and the outer Catch ends the method before anything is posted or put on the
                 ' clipboard.
-                package.packageWeight = myapp.txtOzs.Text + (myapp.txtLbs.Text / 16)
+                package.packageWeight = myapp.txtLbs.Text + (myapp.txtOzs.Text / 16)
                 package.packageWeightSpecified = True
                 package.packageTrackingNumber = tracking
 
