@@ -266,7 +266,7 @@ Public Class frmNewEcommerce
 
     Private Sub cmdNsTest_Click(sender As Object, e As EventArgs) Handles cmdNsTest.Click
         Try
-            Dim bc As New priteNex.netsuite(txtNsAppId.Text)
+            Dim bc As New priteNex.netsuite(txtNsAccount.Text)
             bc.appid = txtNsAppId.Text
             bc.email = txtNsEmail.Text
             bc.password = txtNsPassword.Text
