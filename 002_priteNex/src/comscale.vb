@@ -71,6 +71,15 @@ Public Class comscale
                 ' Settings
                 Dim crlf As String = IIf(My.Settings.scale_CR, vbCr, "") & IIf(My.Settings.scale_LF, vbLf, "")
                 comm.Write("W" + crlf)
+                ' Mono's SerialPort never raises DataReceived: there, the reply is waited for and received here.
+                If Type.GetType("Mono.Runtime") IsNot Nothing Then Task.Run(Sub()
+                                                                                Dim waited As Integer = 0
+                                                                                Do While comm.BytesToRead = 0 AndAlso waited < 2000
+                                                                                    Threading.Thread.Sleep(20)
+                                                                                    waited += 20
+                                                                                Loop
+                                                                                If comm.BytesToRead > 0 Then Receiver(comm, Nothing)
+                                                                            End Sub)
                 RaiseEvent errmsg("sent crlf:")
 
             Else
@@ -96,8 +105,10 @@ Public Class comscale
             RaiseEvent errmsg("Received")
             Do
                 RXCnt = 0
+                Dim RXBytes As New List(Of Byte)
                 Do
                     RXByte = comm.ReadByte()
+                    RXBytes.Add(RXByte)
 
                     RXArray(RXCnt) = LookUpTable(RXByte >> 4)
                     RXCnt += 1
@@ -124,7 +135,7 @@ Public Class comscale
 
                 RaiseEvent scalereadstring(New String(RXArray, 0, RXCnt))
                 Try
-                    Dim d As Double = Convert.ToDouble(Convert.ToInt16(RXArray(4)) + Convert.ToInt16(RXArray(5).ToString) * 256) / 100 * 16
+                    Dim d As Double = Convert.ToDouble(RXBytes(4) + RXBytes(5) * 256) / 100 * 16
                     ' d is in ounces, converted from a value in hundredths of a pound. For
                     ' example, 263 gives d = 42.08, which is 2 lb.
                     Dim l As Double = Math.Floor(d / 16)

@@ -320,4 +320,19 @@ Public Class frmMain
         com.transmit()
     End Sub
 
+    Private Sub cmdScan_Click(sender As Object, e As EventArgs) Handles cmdScan.Click
+        Using cam As New webcam
+            cam.ShowDialog(Me)
+            ' The camera path leaves only the picture (raw "Done"): it is read here.
+            If cam.address.raw = "Done" Then cam.tesdecode(cam.address.img)
+            If cam.address.sname <> "" Then
+                txtCompany.Text = cam.address.sname
+                txtAdd1.Text = cam.address.address
+                txtCity.Text = cam.address.city
+                txtState.Text = cam.address.state
+                txtZip.Text = cam.address.zip
+            End If
+        End Using
+    End Sub
+
 End Class

@@ -34,6 +34,23 @@ Public Class webcam
         AddHandler Load, AddressOf webcam_Load
     End Sub
 
+    ' The camera is listed, or the imager opened with its events wired; the watcher looks for the
+    ' text OnImageEvent writes (addresscaptured.txt, in the current folder).
+    Private Sub webcam_Load(ByVal sender As Object, ByVal e As EventArgs)
+        fsw.Path = My.Computer.FileSystem.CurrentDirectory
+        If My.Settings.useCam Then
+            videoDevices = New AForge.Video.DirectShow.FilterInfoCollection(FilterCategory.VideoInputDevice)
+            If videoDevices.Count = 0 Then cbowebcam.Items.Add("No Video Devices")
+        Else
+            m_arScanners = New Scanner(254) {}
+            m_arSelectedTypes = New Boolean(9) {}
+            m_arScannerTypes = New Short(9) {}
+            m_nArTotalScannersInType = New Integer(5) {}
+            m_xml = New XmlReader
+            performGetScanner()
+        End If
+    End Sub
+
     Public Sub startcapturing()
         Try
             If cbowebcam.SelectedItem <> "No Video Devices" Then
@@ -380,7 +397,7 @@ Public Class webcam
             address.img = CType(pbxImageVideo.Image, Bitmap)
             Try
                 Try
-                    Dim addstring As String() = TextBox1.Text.Split(vbCrLf)
+                    Dim addstring As String() = TextBox1.Text.Split({vbCrLf, vbLf}, StringSplitOptions.None)
                     Dim sub1 As Short = 0
                     If addstring.Length > 2 Then
                         If addstring(0).Contains("""") Then
@@ -660,6 +677,32 @@ Public Class webcam
 
     Private Sub MakeConnectCtrl()
         Connect()
+    End Sub
+
+    ' Opens the imager for the selected scanner types and wires its events.
+    Private Sub Connect()
+        If m_bSuccessOpen Then Exit Sub
+        Dim nStatus As Integer = 1
+        GetSelectedScannerTypes()
+        Try
+            m_pCoreScanner = New CoreScanner.CCoreScanner
+            m_pCoreScanner.Open(0, m_arScannerTypes, m_nNumberOfTypes, nStatus)
+        Catch ex As Exception
+            UpdateResults("OPEN Error - " + ex.Message)
+        End Try
+        DisplayResult(nStatus, "OPEN")
+        If nStatus <> 0 Then Exit Sub
+        m_bSuccessOpen = True
+        AddHandler m_pCoreScanner.ImageEvent, AddressOf OnImageEvent
+        AddHandler m_pCoreScanner.VideoEvent, AddressOf OnVideoEvent
+        AddHandler m_pCoreScanner.PNPEvent, AddressOf OnPNPEvent
+        AddHandler m_pCoreScanner.ScanRMDEvent, AddressOf OnScanRMDEvent
+        AddHandler m_pCoreScanner.CommandResponseEvent, AddressOf OnCommandResponseEvent
+        AddHandler m_pCoreScanner.IOEvent, AddressOf OnIOEvent
+        AddHandler m_pCoreScanner.ScannerNotificationEvent, AddressOf OnScannerNotification
+        AddHandler m_pCoreScanner.BinaryDataEvent, AddressOf On_BinaryDataEvent
+        AddHandler m_docCapMsg.DecodeEvent, AddressOf OnDocCapDecode
+        AddHandler m_docCapMsg.ImageEvent, AddressOf OnDocCapImage
     End Sub
 
     ' Used to test KBE configuration retrieval
@@ -952,7 +995,7 @@ Public Class webcam
         address.raw = TextBox1.Text
         Try
             Try
-                Dim addstring As String() = TextBox1.Text.Split(vbCrLf)
+                Dim addstring As String() = TextBox1.Text.Split({vbCrLf, vbLf}, StringSplitOptions.None)
                 Dim sub1 As Short = 0
                 If addstring.Length > 2 Then
                     If addstring(0).Contains("""") Then
