@@ -1,13 +1,16 @@
 #!/bin/bash
-# The README's start command (as root): installs what is missing, builds, starts the stand-ins and
-# runs priteNex under $DISPLAY, else inside Xvfb.
+# The README's start command (as root): installs what is missing, builds, starts the stand-ins (the
+# scale weighs WEIGHT hundredths of a pound, default 263) and runs priteNex under $DISPLAY, else
+# inside Xvfb.   usage: start.sh [WEIGHT]
 set -u
 cd "$(dirname "$0")"
 bash stubs/setup.sh || exit 1
 dotnet build 002_priteNex/src/priteNex.vbproj -nologo -v:q || exit 1
+export MONO_IOMAP=all STUBS_RUN_DIR=${STUBS_RUN_DIR:-/tmp/stubs-run}
 bash stubs/servers/start.sh || exit 1
-export MONO_IOMAP=all
+bash stubs/scale/start.sh "${1:-263}" || exit 1
 cd 002_priteNex/src/bin/Debug/net48
+export LD_PRELOAD=$STUBS_RUN_DIR/libptymodem.so
 if [ -n "${DISPLAY:-}" ]; then
   exec mono priteNex.exe
 else
