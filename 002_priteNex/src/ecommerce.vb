@@ -129,7 +129,7 @@ Public Class ecommerce
                 amaz.updatetracking(r, tracking, carrier, method)
             End If
             If r.source.ToLower = "bigcommerce" Then
-                Dim bc As New priteNex.clsbigCommerce(r.account("Url"), r.account("Key"))
+                Dim bc As New priteNex.clsbigCommerce(r.account("url"), r.account("Key"))
                 bc.updatetracking(r, tracking, carrier, method)
             End If
             If r.source.ToLower = "shopify" Then

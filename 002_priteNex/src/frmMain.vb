@@ -335,4 +335,10 @@ Public Class frmMain
         End Using
     End Sub
 
+    Private Sub cmdStores_Click(sender As Object, e As EventArgs) Handles cmdStores.Click
+        If myecommerce Is Nothing OrElse myecommerce.IsDisposed Then myecommerce = New frmecommerce
+        myecommerce.Show()
+        myecommerce.Activate()
+    End Sub
+
 End Class

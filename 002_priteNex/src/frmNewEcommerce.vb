@@ -180,7 +180,7 @@ Public Class frmNewEcommerce
                 Dim parm1 As New JObject
                 parm1.Add("Type", "WooCommerce")
                 parm1.Add("Name", txtWooName.Text)
-                parm1.Add("Url", txtWooSite.Text)
+                parm1.Add("Site", txtWooSite.Text)
                 parm1.Add("Secret", txtWooSecret.Text)
                 parm1.Add("Key", txtWooKey.Text)
                 parm1.Add("lastcall", Now.AddDays(-1))
@@ -198,8 +198,8 @@ Public Class frmNewEcommerce
                 ' settings must use the same spelling.
                 parm1.Add("Type", "veraCore")
                 parm1.Add("Name", txtVeraCoreName.Text)
-                ' The RHU value is stored as Url, the password as Secret and the username as Key.
-                parm1.Add("Url", txtVeraCoreRHU.Text)
+                ' The RHU value is stored as Site, the password as Secret and the username as Key.
+                parm1.Add("Site", txtVeraCoreRHU.Text)
                 parm1.Add("Secret", txtVeraCoreSecret.Text)
                 parm1.Add("Key", txtVeraCoreUser.Text)
                 parm1.Add("lastcall", Now.AddDays(-1))

@@ -87,7 +87,7 @@ Public Class shopifyClient
                     ' the quantities summed so far.
                     Try
                         r.numberitems = 0
-                        Dim dtl(msg("line_items").Count) As ecommerce.details
+                        Dim dtl(msg("line_items").Count - 1) As ecommerce.details
                         Dim kdtl As Integer = 0
                         For Each c As JObject In msg("line_items")
                             dtl(kdtl) = New ecommerce.details
@@ -99,7 +99,7 @@ Public Class shopifyClient
                             ' This is the line item's own id, which updatetracking sends back as
                             ' the fulfilled line item.
                             dtl(kdtl).prodid = c("id").ToString()
-                            dtl(kdtl).ozs = CDbl(c("grams").ToString()) * 28.3495
+                            dtl(kdtl).ozs = CDbl(c("grams").ToString()) / 28.3495
                             ' Quantities are summed across lines, so lines with quantities 3 and 2
                             ' give 5.
                             r.numberitems += CDbl(c("quantity").ToString())

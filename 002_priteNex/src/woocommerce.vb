@@ -248,7 +248,7 @@ Public Class woocommerce
     ''' order.
     ''' </summary>
     Public Function getorder(id As String)
-        Dim restAPI As String = callserver("GET", "orders/" & id, "")
+        Dim restAPI As String = callserver("GET", "orders/" & id, "").API.GetRestful("orders/" & id).Result
         Dim mainclass = modMain.json_decode(restAPI)
         Dim ecom As New ecommerce(0)
         Dim orderdate As Date
