@@ -84,6 +84,11 @@ Public Class frmMain
             txtTracking.Text = reply("tracking").ToString
             printlabel(reply("label").ToString)
             updatestatus("Shipped " & txtTracking.Text & ", cost " & reply("cost").ToString)
+            ' A recipient taken from a store order gets its tracking number sent back to that store.
+            If frmecommerce.currentorder IsNot Nothing Then
+                Call New ecommerce().updatetracking(frmecommerce.currentorder, txtTracking.Text, carrier, service)
+                frmecommerce.currentorder = Nothing
+            End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Ship")
         End Try
