@@ -83,10 +83,18 @@ Public Class StoresTests
         Assert.Equal(r.zip, f.txtZip.Text)
         Assert.Same(r, frmecommerce.currentorder)
 
-        ' As frmMain's Ship does after a label.
-        Dim tracking As String = "9400111" & Now.Ticks
-        UI.Run(Sub() Call New ecommerce().updatetracking(frmecommerce.currentorder, tracking, "USPS", "Priority"))
-        Assert.Equal(tracks, IO.File.ReadAllText(RunFile(file)).Contains(tracking))
+        ' A label shipped to that recipient sends its tracking number to the store.
+        UI.Run(Sub()
+                   f.TabControl1.SelectedIndex = 0
+                   f.txtLbs.Text = "1" : f.txtOzs.Text = "0"
+                   f.cmdRates.PerformClick()
+                   f.lstRates.Items(0).Selected = True
+                   f.txtTracking.Text = ""
+                   f.cmdShip.PerformClick()
+               End Sub)
+        Assert.NotEqual("", f.txtTracking.Text)
+        Assert.Null(frmecommerce.currentorder)
+        Assert.Equal(tracks, IO.File.ReadAllText(RunFile(file)).Contains(f.txtTracking.Text))
     End Sub
 
     <Theory>
