@@ -346,4 +346,14 @@ Public Class frmMain
         myecommerce.Activate()
     End Sub
 
+    Private Sub cmdRegUps_Click(sender As Object, e As EventArgs) Handles cmdRegUps.Click
+        Dim reg As New frmRegUps
+        reg.ShowDialog(Me)
+    End Sub
+
+    Private Sub cmdRegUpsDAP_Click(sender As Object, e As EventArgs) Handles cmdRegUpsDAP.Click
+        Dim reg As New frmRegUpsDAP
+        reg.ShowDialog(Me)
+    End Sub
+
 End Class

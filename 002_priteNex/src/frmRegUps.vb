@@ -48,9 +48,9 @@ Public Class frmRegUps
             xml = New XmlDocument
             xml.LoadXml(ret.ToString)
         Catch ex As Exception
-            ' A non-XML result is taken to be the Exception that sendLicenseRequest returns
+            ' A non-XML result is taken to be the error text that sendLicenseRequest returns
             ' instead of throwing.
-            MsgBox(CType(ret, Exception).Message, MsgBoxStyle.Critical)
+            MsgBox(ret, MsgBoxStyle.Critical)
             Exit Sub
         End Try
         txtupsPass.Text = xml.GetElementsByTagName("UserName").Item(0).InnerText

@@ -67,7 +67,7 @@ Public Class frmRegUpsDAP
         jResp = Newtonsoft.Json.JsonConvert.DeserializeObject(j)
         jResp.Item("pickup").Item("company") = txtCompany.Text
         jResp.Item("pickup").Item("contact") = txtContact.Text
-        jResp.Item("pickup").Item("address1") = txtAddress1.Text
+        jResp.Item("pickup").Item("address") = txtAddress1.Text
         jResp.Item("pickup").Item("address2") = txtAddress2.Text
         jResp.Item("pickup").Item("city") = txtCity.Text
         jResp.Item("pickup").Item("state") = txtState.Text
