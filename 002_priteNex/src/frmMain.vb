@@ -307,6 +307,20 @@ Public Class frmMain
         map.ShowDialog(Me)
     End Sub
 
+    Private Sub cmdPrintPL_Click(sender As Object, e As EventArgs) Handles cmdPrintPL.Click
+        Dim dt As DataTable = getplData(txtPLid.Text)
+        If dt Is Nothing Then Exit Sub
+        Try
+            Dim pl As New crQBPL
+            pl.SetDataSource(dt)
+            pl.PrintOptions.PrinterName = My.Settings.reportPrinter
+            pl.PrintToPrinter(1, False, 0, 0)
+            updatestatus("Packing list " & txtPLid.Text & " printed")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Packing list")
+        End Try
+    End Sub
+
     Private Sub cmdWeigh_Click(sender As Object, e As EventArgs) Handles cmdWeigh.Click
         If com Is Nothing Then
             com = New comscale

@@ -51,4 +51,24 @@ Public Class DatabaseTests
         Assert.Equal(3, quoted.Rows.Count)
         Assert.Equal({"sku", "description", "quantity"}, plain.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))
     End Sub
+
+    <Fact>
+    Public Sub PrintedPackingListHoldsThePackageLines()
+        Dim f = Session.Main()
+        Dim before = PrinterText().Length
+        UI.Run(Sub()
+                   UseLocalDatabase(f)
+                   f.txtPLid.Text = "O'BRIEN-1003"
+                   f.tcSettings.SelectedIndex = 3
+                   f.txtreportPrinter.Text = "localhost"
+                   f.tcSettings.SelectedIndex = 4
+                   f.cmdPrintPL.PerformClick()
+               End Sub)
+        Assert.True(UI.WaitFor(Function() PrinterText().Length > before), "the printer got no packing list")
+        Dim printed = PrinterText().Substring(before)
+        For Each r As DataRow In getplData("O'BRIEN-1003").Rows
+            Assert.Contains(r("sku").ToString, printed)
+        Next
+        Assert.DoesNotContain(getplData("1001").Rows(0)("sku").ToString, printed)
+    End Sub
 End Class

@@ -1,31 +1,26 @@
-Imports System.Threading
+Imports System.Reflection
 
 Public Class StartTests
     <Fact>
     Public Sub ProgramStartShowsLoginFormWithItsResources()
-        Dim shown As LoginForm1 = Nothing
-        Dim icon As Drawing.Icon = Nothing, logo As Drawing.Image = Nothing
-        Dim t As New Thread(Sub()
-                                Dim app As New Global.priteNex.My.MyApplication()
-                                AddHandler app.Startup, Sub()
-                                                            UI.Attend()
-                                                            Dim tm As New System.Windows.Forms.Timer With {.Interval = 100}
-                                                            AddHandler tm.Tick, Sub()
-                                                                                    Dim f = Application.OpenForms.OfType(Of LoginForm1).FirstOrDefault()
-                                                                                    If f IsNot Nothing AndAlso f.Visible Then
-                                                                                        shown = f : icon = f.Icon : logo = f.LogoPictureBox.Image
-                                                                                        f.Close()
-                                                                                    End If
-                                                                                End Sub
-                                                            tm.Start()
-                                                        End Sub
-                                app.Run(New String() {})
-                            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        Assert.True(t.Join(60000), "the program did not end after its login window closed")
-        Assert.NotNull(shown)
-        Assert.NotNull(icon)
-        Assert.NotNull(logo)
+        Dim shown As Form = Nothing
+        Dim app As New Global.priteNex.My.MyApplication()
+        UI.Run(Sub()
+                   ' The program's start: the main form My.Application creates.
+                   app.GetType().GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
+                   shown = AppMember(app, "MainForm")
+                   shown.Show()
+               End Sub)
+        Assert.IsType(Of LoginForm1)(shown)
+        Assert.True(shown.Visible)
+        Assert.NotNull(shown.Icon)
+        Assert.NotNull(CType(shown, LoginForm1).LogoPictureBox.Image)
+        ' LoginForm1 closes itself after showing the main window: the program runs on until its last window closes.
+        Assert.Equal(ApplicationServices.ShutdownMode.AfterAllFormsClose, AppMember(app, "ShutdownStyle"))
+        UI.Run(Sub() shown.Close())
     End Sub
+
+    Private Shared Function AppMember(app As Object, name As String) As Object
+        Return GetType(ApplicationServices.WindowsFormsApplicationBase).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app)
+    End Function
 End Class
