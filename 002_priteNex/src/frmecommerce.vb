@@ -189,34 +189,13 @@ Public Class frmecommerce
             Case "Shopify"
                 Return New shopifyClient(field(store, "Domain"), field(store, "Key"), field(store, "Pass"), field(store, "Secret")).getordersbydate(lastcall)
             Case "NetSuite"
-                Dim ns As netsuite = newnetsuite(store)
-                Return ns.getorders(CStr(Now))
+                Return storeclass(type, store).getorders(CStr(Now))
             Case "Volusion"
-                Dim vol As New volusion
-                vol.email = field(store, "Email")
-                vol.password = field(store, "Password")
-                vol.site = field(store, "Site")
-                Return vol.getorders(CStr(lastcall))
+                Return storeclass(type, store).getorders(CStr(lastcall))
             Case "Magento"
                 Return New magento().getorders(field(store, "Url"), "Processing", field(store, "User"), field(store, "Key"))
-            Case "WooCommerce"
-                Dim woo As New woocommerce
-                woo.key = field(store, "Key")
-                woo.secret = field(store, "Secret")
-                woo.site = field(store, "Site")
-                Return woo.getorders()
-            Case "veraCore"
-                Dim vera As New veraCore
-                vera.key = field(store, "Key")
-                vera.secret = field(store, "Secret")
-                vera.site = field(store, "Site")
-                Return vera.getorders()
-            Case "Kodak"
-                Dim kodak As New clsKodak
-                kodak.key = field(store, "Key")
-                kodak.secret = field(store, "Secret")
-                kodak.site = field(store, "Site")
-                Return kodak.getorders()
+            Case "WooCommerce", "veraCore", "Kodak"
+                Return storeclass(type, store).getorders()
         End Select
         Return Nothing
     End Function
@@ -224,45 +203,31 @@ Public Class frmecommerce
     ''' <summary>One order from the store by its id, for the types whose class can look one up.</summary>
     Private Function getorder(type As String, store As JObject, id As String) As ecommerce.record
         Select Case type
-            Case "NetSuite"
-                Return newnetsuite(store).getorder(id)
-            Case "Volusion"
-                Dim vol As New volusion
-                vol.email = field(store, "Email")
-                vol.password = field(store, "Password")
-                vol.site = field(store, "Site")
-                Return vol.getorder(id)
+            Case "NetSuite", "Volusion", "veraCore", "Kodak"
+                Return storeclass(type, store).getorder(id)
             Case "Magento"
                 Return New magento().getorder(field(store, "Url"), "Processing", field(store, "User"), field(store, "Key"), id)
             Case "WooCommerce"
-                Dim woo As New woocommerce
-                woo.key = field(store, "Key")
-                woo.secret = field(store, "Secret")
-                woo.site = field(store, "Site")
-                Return woo.getorder(id).records(0)
-            Case "veraCore"
-                Dim vera As New veraCore
-                vera.key = field(store, "Key")
-                vera.secret = field(store, "Secret")
-                vera.site = field(store, "Site")
-                Return vera.getorder(id)
-            Case "Kodak"
-                Dim kodak As New clsKodak
-                kodak.key = field(store, "Key")
-                kodak.secret = field(store, "Secret")
-                kodak.site = field(store, "Site")
-                Return kodak.getorder(id)
+                Return storeclass(type, store).getorder(id).records(0)
         End Select
         Return Nothing
     End Function
 
-    Private Shared Function newnetsuite(store As JObject) As netsuite
-        Dim ns As New netsuite(field(store, "Account"))
-        ns.appid = field(store, "AppId")
-        ns.email = field(store, "Email")
-        ns.password = field(store, "Password")
-        ns.account = field(store, "Account")
-        Return ns
+    ''' <summary>The class of a store type that keeps the store's account in its fields, set up for the entry.</summary>
+    Private Shared Function storeclass(type As String, store As JObject) As Object
+        Select Case type
+            Case "NetSuite"
+                Return New netsuite(field(store, "Account")) With {.appid = field(store, "AppId"), .email = field(store, "Email"), .password = field(store, "Password"), .account = field(store, "Account")}
+            Case "Volusion"
+                Return New volusion With {.email = field(store, "Email"), .password = field(store, "Password"), .site = field(store, "Site")}
+            Case "WooCommerce"
+                Return New woocommerce With {.key = field(store, "Key"), .secret = field(store, "Secret"), .site = field(store, "Site")}
+            Case "veraCore"
+                Return New veraCore With {.key = field(store, "Key"), .secret = field(store, "Secret"), .site = field(store, "Site")}
+            Case "Kodak"
+                Return New clsKodak With {.key = field(store, "Key"), .secret = field(store, "Secret"), .site = field(store, "Site")}
+        End Select
+        Return Nothing
     End Function
 
     Private Function listorder(r As ecommerce.record) As ListViewItem
@@ -302,7 +267,7 @@ Public Class frmecommerce
         myapp.Activate()
         If r.source.ToLower = "netsuite" Then
             Dim pick As New frmnsShip
-            pick.showorder(newnetsuite(r.account), r.orderid)
+            pick.showorder(storeclass("NetSuite", r.account), r.orderid)
             pick.Show()
         End If
     End Sub
