@@ -23,6 +23,15 @@ Public Module RunFolder
         Return IO.Path.Combine(If(Environment.GetEnvironmentVariable("STUBS_RUN_DIR"), "/tmp/stubs-run"), name)
     End Function
 
+    ''' <summary>Puts a stand-in's data file in the run folder back as the repository holds it.</summary>
+    Public Sub ResetRunData(file As String)
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until IO.Directory.Exists(IO.Path.Combine(dir, "stubs", "servers", "data"))
+            dir = IO.Path.GetDirectoryName(dir.TrimEnd("/"c))
+        Loop
+        IO.File.Copy(IO.Path.Combine(dir, "stubs", "servers", "data", file), RunFile(file), True)
+    End Sub
+
     ''' <summary>What the port-9100 label printer stand-in has received.</summary>
     Public Function PrinterText() As String
         Return If(IO.File.Exists(RunFile("printer.out")), IO.File.ReadAllText(RunFile("printer.out")), "")

@@ -7,15 +7,6 @@ Imports Newtonsoft.Json.Linq
 ''' store's stand-in (stubs/servers/modules).
 ''' </summary>
 Public Class StoresTests
-    ''' <summary>Puts a store stand-in's data back as the repository holds it.</summary>
-    Private Shared Sub ResetStore(file As String)
-        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.Directory.Exists(IO.Path.Combine(dir, "stubs", "servers", "data"))
-            dir = IO.Path.GetDirectoryName(dir.TrimEnd("/"c))
-        Loop
-        IO.File.Copy(IO.Path.Combine(dir, "stubs", "servers", "data", file), RunFile(file), True)
-    End Sub
-
     ''' <summary>A fresh store window on the given stores, opened from the settings page's Stores button.</summary>
     Private Shared Function OpenStores(f As frmMain, stores As String) As frmecommerce
         If myecommerce IsNot Nothing Then myecommerce.Close()
@@ -32,10 +23,13 @@ Public Class StoresTests
     <InlineData("Shopify", 2, "Button6", "txtshopname=Mugs|txtShopKey=shpat_7d1e64c0a95b|txtShopDomain=localhost", "shopify.json", "5102451001 5102451002", True)>
     <InlineData("Volusion", 4, "Button2", "txtVolusionName=Soaps|txtVolusionEmail=owner@volusion-shop.example|txtVolusionPassword=A3F0C9E1B27D4E86|txtVolusionSite=localhost", "volusion.json", "3301 3302", False)>
     <InlineData("WooCommerce", 7, "Button8", "txtWooName=Prints|txtWooSite=https://localhost|txtWooKey=ck_4b7e1f09c2d3a8e5|txtWooSecret=cs_91d0a7f3e6b24c18", "woocommerce.json", "727 728", True)>
+    <InlineData("NetSuite", 3, "cmdNsTest", "txtNsName=Harbor Line|txtNsEmail=shipping@harborline.example|txtNsPassword=Tide-Pack-2207|txtNsAccount=TSTDRV2207311|txtNsAppId=7A1C3E52-94B0-4D6F-8E21-5C0B9F3D6A74", "netsuite.json", "8841 8847", True)>
+    <InlineData("Magento", 6, "Button7", "txtmagentoname=Kitchen|txtMagentoUrl=https://localhost|txtMagentouser=shipapi|txtMagentoKey=mage-key-4411", "magento.json", "100000051 100000052", True)>
+    <InlineData("veraCore", 8, "cmdVeraCoreTest", "txtVeraCoreName=Warehouse|txtVeraCoreRHU=rhu244|txtVeraCoreUser=wh-shipper|txtVeraCoreSecret=vc-pass-907", "veracore.json", "PKG-70411 PKG-70418", True)>
     <InlineData("Kodak", 9, "cmdKodakTest", "txtKodakName=Photo supplies|txtKodakUrl=https://localhost|txtKodakUser=PARTNER_SHIP01|txtKodakPass=kd-Partner-2291", "kodak.json", "0081234503 0081234504", True)>
     Public Sub StoreIsAddedDownloadedUsedAndGetsTheTracking(type As String, tab As Integer, testButton As String, boxes As String, file As String, orders As String, tracks As Boolean)
         Dim f = Session.Main()
-        ResetStore(file)
+        ResetRunData(file)
         IO.File.Delete(IO.Path.Combine(Application.StartupPath, "ec_orders.json"))
         Dim stores As frmecommerce = Nothing
         UI.Messages.Clear()
