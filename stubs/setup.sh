@@ -25,7 +25,8 @@ fi
 # Every outside host the program calls (shared STANDINS.md), plus any a server module declares.
 NAMES="service.example dev.example updates.postage-app.example www.vendor-downloads.example
 onlinetools.ups.com wwwcie.ups.com production.shippingapis.com secure.shippingapis.com
-webservices.netsuite.com warehouse-tenant.example mws.amazonservices.com api.ebay.com auth.ebay.com"
+webservices.netsuite.com warehouse-tenant.example mws.amazonservices.com api.ebay.com auth.ebay.com
+rates-db.example"
 NAMES=$( (echo $NAMES | tr ' ' '\n'; python3 "$HERE/servers/server.py" --hosts) | grep -v '^localhost$' | grep -v '^127\.' | sort -u)
 
 CA_DIR=/etc/stubs-ca

@@ -694,4 +694,14 @@ Partial Class frmRegUps
     Friend WithEvents txtControllerid As TextBox
     Friend WithEvents Label18 As Label
     Friend WithEvents Label22 As Label
+
+    ' Get Access fills the Finish page's boxes before that page is first shown, and a binding writes
+    ' a box's text to its setting only once the box is created: these write it as it changes.
+    Private Sub txtupsPass_TextChanged(sender As Object, e As EventArgs) Handles txtupsPass.TextChanged
+        My.Settings.upsPass = txtupsPass.Text
+    End Sub
+
+    Private Sub txtupskey_TextChanged(sender As Object, e As EventArgs) Handles txtupskey.TextChanged
+        My.Settings.upsKey = txtupskey.Text
+    End Sub
 End Class

@@ -2,7 +2,8 @@
 """The one stand-in server for the outside services the program calls (see shared STANDINS.md).
 
 Listens on 127.0.0.1: port 80 (http), 443 (https, certificate made by stubs/setup.sh) and 9100 (raw
-label printer: each connection's bytes are appended to <run folder>/printer.out). At start it copies
+label printer: each connection's bytes are appended to <run folder>/printer.out) and 1433 (tds.py, the
+rates database's SQL Server). At start it copies
 data/ into the run folder ($STUBS_RUN_DIR, default /tmp/stubs-run); handlers keep their state there.
 
 Handler modules: every modules/*.py is loaded at start. A module defines
@@ -32,6 +33,7 @@ HERE = os.path.dirname(os.path.abspath(__file__))
 sys.dont_write_bytecode = True  # keep the source tree free of __pycache__
 sys.path.insert(0, HERE)
 import stub  # noqa: E402
+import tds  # noqa: E402
 
 CERT = os.environ.get("STUBS_CERT", "/etc/stubs-ca/server.crt")
 KEY = os.environ.get("STUBS_KEY", "/etc/stubs-ca/server.key")
@@ -170,7 +172,8 @@ def main():
     ctx = ssl.SSLContext(ssl.PROTOCOL_TLS_SERVER)
     ctx.load_cert_chain(CERT, KEY)
     https.socket = ctx.wrap_socket(https.socket, server_side=True, do_handshake_on_connect=False)
-    servers = [Server((BIND, 80), Handler), https, PrinterServer((BIND, 9100), PrinterHandler)]
+    servers = [Server((BIND, 80), Handler), https, PrinterServer((BIND, 9100), PrinterHandler),
+               tds.TdsServer((BIND, 1433), tds.TdsHandler)]
     for s in servers[1:]:
         threading.Thread(target=s.serve_forever, daemon=True).start()
     sys.stderr.write("stand-in server: run folder %s, hosts %s\n" % (stub.RUN_DIR, " ".join(sorted(HOSTS))))

@@ -1,6 +1,6 @@
 #!/bin/bash
 # Starts the stand-in server (server.py: outside services on 127.0.0.1 ports 80/443, label printer on
-# 9100) in the background and waits until its ports answer. Run folder: $STUBS_RUN_DIR (default
+# 9100, rates database on 1433) in the background and waits until its ports answer. Run folder: $STUBS_RUN_DIR (default
 # /tmp/stubs-run), holding the data copies, printer.out, server.log and server.pid. Needs root
 # (ports below 1024) and the certificate made by ../setup.sh. Already running: left as it is.
 HERE=$(cd "$(dirname "$0")" && pwd)
@@ -19,7 +19,7 @@ for _ in $(seq 1 100); do
     echo "stand-in server failed to start:" >&2; cat "$RUN/server.log" >&2; rm -f "$RUN/server.pid"; exit 1
   fi
   up=1
-  for port in 80 443 9100; do
+  for port in 80 443 9100 1433; do
     (exec 3<>/dev/tcp/127.0.0.1/$port) 2>/dev/null || up=0
   done
   if [ $up = 1 ]; then
@@ -28,5 +28,5 @@ for _ in $(seq 1 100); do
   fi
   sleep 0.1
 done
-echo "stand-in server did not answer on ports 80, 443, 9100" >&2
+echo "stand-in server did not answer on ports 80, 443, 9100, 1433" >&2
 kill $PID; rm -f "$RUN/server.pid"; exit 1

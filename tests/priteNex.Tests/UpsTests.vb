@@ -1,6 +1,6 @@
 ''' <summary>
 ''' UPS registration (issue 9): frmMain's Register UPS / Register UPS DAP open frmRegUps / frmRegUpsDAP,
-''' which talk to the UPS and Panda stand-ins (stubs/servers).
+''' which talk to the UPS, Panda and rates database stand-ins (stubs/servers).
 ''' </summary>
 Public Class UpsTests
     <Fact>
@@ -23,8 +23,8 @@ Public Class UpsTests
     End Sub
 
     <Fact>
-    Public Sub RegistrationPassesLicenseAndProcessRegisterAndEndsAtTheSqlStep()
-        Dim page As Integer
+    Public Sub RegistrationEndsOnTheFinishPageAndCloseSavesTheUpsUser()
+        Dim page As Integer, user As String = Nothing, key As String = Nothing
         OnDialog(Of frmRegUps)(Function(m) m.cmdRegUps,
                                Sub(f)
                                    f.chkAgree.Checked = True
@@ -36,12 +36,18 @@ Public Class UpsTests
                                    f.txtInvNbr.Text = "INV100" : f.txtInvAMOUNT.Text = "125.40" : f.txtInvDate.Text = "20261201"
                                    f.Button2.PerformClick()
                                    page = f.tcUps.SelectedIndex
+                                   user = f.txtupsPass.Text : key = f.txtupskey.Text
+                                   f.Button1.PerformClick()
                                End Sub)
-        ' sendLicenseRequest's error text: the SQL Server's failure and its stack trace, which runs through
-        ' the SQL step that follows only a "Success" from ProcessRegister.
-        Dim msg = Assert.Single(UI.Messages)
-        Assert.Contains("zenverixForUps.exec", msg)
-        Assert.Equal(1, page)
+        Assert.Empty(UI.Messages)
+        Assert.Equal(2, page)
+        ' The user sp_createuser stored in the rates database stand-in, read back through sp_getuser.
+        Dim stored = Newtonsoft.Json.Linq.JArray.Parse(IO.File.ReadAllText(RunFile("rates-db.json"))).Last
+        Assert.Equal("Example Goods", CStr(stored("company")))
+        Assert.Equal(CStr(stored("userid")), user)
+        Assert.Equal(CStr(stored("license")), key)
+        Assert.Equal(user, My.Settings.upsPass)
+        Assert.Equal(key, My.Settings.upsKey)
     End Sub
 
     ''' <summary>Fills frmRegUpsDAP with a pickup address line and clicks Get Access; True when the form closed.</summary>
