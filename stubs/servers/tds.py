@@ -92,34 +92,12 @@ class Reader:
     def text(self, chars):
         return self.take(2 * chars).decode("utf-16-le")
 
-    def plp(self):
-        if self.unpack("<Q") == 0xFFFFFFFFFFFFFFFF:
-            return None
-        out = b""
-        while True:
-            n = self.unpack("<I")
-            if n == 0:
-                return out
-            out += self.take(n)
-
     def value(self):
-        kind = self.unpack("<B")
-        if kind in (0xE7, 0xEF, 0xA7, 0xAF):  # nvarchar, nchar, varchar, char
-            size = self.unpack("<H")
-            self.take(5)
-            raw = self.plp() if size == 0xFFFF else self.take_len()
-            if raw is None:
-                return None
-            return raw.decode("utf-16-le" if kind in (0xE7, 0xEF) else "cp1252")
-        if kind == 0x26:  # intn
-            self.take(1)
-            n = self.unpack("<B")
-            return int.from_bytes(self.take(n), "little", signed=True) if n else None
-        raise SqlError(8016, "The stand-in takes no parameter of TDS type 0x%02X." % kind)
-
-    def take_len(self):
+        if self.unpack("<B") != 0xE7:  # nvarchar: AddWithValue's strings
+            raise SqlError(8016, "The stand-in takes only nvarchar parameters.")
+        self.take(7)  # max length, collation
         n = self.unpack("<H")
-        return None if n == 0xFFFF else self.take(n)
+        return None if n == 0xFFFF else self.take(n).decode("utf-16-le")
 
 
 def rpc_call(payload):
@@ -197,8 +175,6 @@ class TdsHandler(socketserver.BaseRequestHandler):
                 self.send(prelogin_reply())
             elif kind == 0x10:
                 self.send(login_reply())
-            elif kind == 0x06:
-                self.send(done(0xFD, 0x20))
             else:
                 try:
                     if kind != 0x03:
