@@ -17,6 +17,7 @@ namespace lanraRio
         {
             try
             {
+                apppath = Application.StartupPath + "\\qb\\";
                 // Dir returns an empty string when the settings file is absent, so the file is
                 // only written on first run.
                 if (Operators.CompareString(FileSystem.Dir(Application.StartupPath + "\\myqbsettings.zenverix", FileAttribute.Normal), "", false) == 0)
