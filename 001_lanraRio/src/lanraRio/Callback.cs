@@ -37,8 +37,7 @@ namespace lanraRio
             catch (Exception se)
             {
                 ProjectData.SetProjectError(se);
-                Exception ex = se;
-                Interaction.MsgBox(ex.Message);
+                Interaction.MsgBox(se.Message);
                 ProjectData.ClearProjectError();
             }
         }
@@ -84,8 +83,7 @@ namespace lanraRio
             catch (Exception se)
             {
                 ProjectData.SetProjectError(se);
-                Exception ex = se;
-                this.Logit("lanrario:" + Conversions.ToString(DateAndTime.Now) + ":" + ex.Message);
+                this.Logit("lanrario:" + Conversions.ToString(DateAndTime.Now) + ":" + se.Message);
                 // Without these flags, cleanup would call EndSession or CloseConnection on a
                 // session or connection that never opened.
                 if (sessionBegun)
@@ -127,8 +125,7 @@ namespace lanraRio
                 catch (Exception se)
                 {
                     ProjectData.SetProjectError(se);
-                    Exception ex = se;
-                    this.Logit("lanrario:" + Conversions.ToString(DateAndTime.Now) + ":" + ex.Message);
+                    this.Logit("lanrario:" + Conversions.ToString(DateAndTime.Now) + ":" + se.Message);
                     ProjectData.ClearProjectError();
                 }
 
@@ -169,8 +166,7 @@ namespace lanraRio
                                 catch (Exception se)
                                 {
                                     ProjectData.SetProjectError(se);
-                                    Exception ex = se;
-                                    this.Logit("lanrario:" + Conversions.ToString(DateAndTime.Now) + ":" + ex.Message);
+                                    this.Logit("lanrario:" + Conversions.ToString(DateAndTime.Now) + ":" + se.Message);
                                     ProjectData.ClearProjectError();
                                 }
                                 finally
@@ -197,8 +193,7 @@ namespace lanraRio
             catch (Exception se)
             {
                 ProjectData.SetProjectError(se);
-                var ex = se;
-                this.Logit("lanrario:" + Conversions.ToString(DateAndTime.Now) + ":" + ex.Message);
+                this.Logit("lanrario:" + Conversions.ToString(DateAndTime.Now) + ":" + se.Message);
                 ProjectData.ClearProjectError();
 
             }
@@ -224,7 +219,6 @@ namespace lanraRio
             {
                 // Logging errors are dropped so a failing log never stops event handling.
                 ProjectData.SetProjectError(se);
-                var ex = se;
                 ProjectData.ClearProjectError();
 
             }
