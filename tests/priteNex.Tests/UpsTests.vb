@@ -1,5 +1,5 @@
 ''' <summary>
-''' UPS registration (issue 9): frmMain's Register UPS / Register UPS DAP open frmRegUps / frmRegUpsDAP,
+''' UPS registration: frmMain's Register UPS / Register UPS DAP open frmRegUps / frmRegUpsDAP,
 ''' which talk to the UPS, Panda and rates database stand-ins (stubs/servers).
 ''' </summary>
 Public Class UpsTests
