@@ -1,4 +1,5 @@
-' Types and events lost from the generated EwsLabelService proxy, restored as stubs.
+' The rest of the generated EwsLabelService proxy: events, handler delegates, and the request and
+' response types as empty placeholders.
 Option Strict Off
 Option Explicit On
 
