@@ -1,4 +1,5 @@
-' Types lost from the generated OMS proxy, restored as stubs; the enum members are placeholders.
+' The rest of the generated OMS proxy: handler delegates, event arguments, and the data types as
+' empty placeholders; each enum member is a placeholder.
 Imports System.ComponentModel
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
