@@ -17,6 +17,7 @@ namespace lanraRio
         {
             try
             {
+                // Set before the first-run write below, so a failed write can't leave it null.
                 apppath = Application.StartupPath + "\\qb\\";
                 // Dir returns an empty string when the settings file is absent, so the file is
                 // only written on first run.
@@ -28,10 +29,6 @@ namespace lanraRio
                     FileSystem.Print(saveFP, Application.StartupPath + "\\qb\\");
                     FileSystem.FileClose(new int[] { saveFP });
                 }
-
-                // Always set here, because the branch above runs only when the settings file is
-                // missing.
-                apppath = Application.StartupPath + "\\qb\\";
                 
             }
             catch (Exception se)
