@@ -189,15 +189,15 @@ Namespace BigCommerce.RestApi.Core
         ''' These link lists have no DataMember, so data-contract reading leaves them Nothing; only
         ''' XmlSerializer fills them, from link elements with unqualified names.
         ''' </summary>
-        <XmlArrayItem("link", GetType(link))> _
+        <XmlArrayItem("link", GetType(link()))> _
         <XmlArray(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> _
         Public Property products As link()()
 
-        <XmlArrayItem("link", GetType(link))> _
+        <XmlArrayItem("link", GetType(link()))> _
         <XmlArray(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> _
         Public Property shipping_addresses As link()()
 
-        <XmlArrayItem("link", GetType(link))> _
+        <XmlArrayItem("link", GetType(link()))> _
         <XmlArray(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> _
         Public Property coupons As link()()
 
