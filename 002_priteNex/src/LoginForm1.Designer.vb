@@ -128,7 +128,7 @@ Partial Class LoginForm1
         Me.txtPort.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.0!)
         Me.txtPort.Location = New System.Drawing.Point(358, 58)
         Me.txtPort.Name = "txtPort"
-        Me.txtPort.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.txtPort.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtPort.Size = New System.Drawing.Size(64, 23)
         Me.txtPort.TabIndex = 123
         Me.txtPort.Text = My.MySettings.Default.pport
