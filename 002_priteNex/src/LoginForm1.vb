@@ -93,7 +93,7 @@ Public Class LoginForm1
             targetDirectory = Application.StartupPath
             Dim userName As String = System.Environment.UserName
             Dim directoryInfo As New IO.DirectoryInfo(targetDirectory)
-            Dim dirSecurity As New Security.AccessControl.DirectorySecurity()
+            Dim dirSecurity As Security.AccessControl.DirectorySecurity = directoryInfo.GetAccessControl()
             Dim accountSID As New Security.Principal.NTAccount(userName)
             Dim hasAccessRule As Boolean = False
             Dim collection As Security.AccessControl.AuthorizationRuleCollection
