@@ -48,10 +48,10 @@ Namespace ZebraLabels
                     ws = ws1.GetStream
                 End If
             Catch ex As Exception
-
+                Throw
             End Try
-            ' BeginWrite gets no callback, so this returns before the data is sent.
-            ws.BeginWrite(System.Text.ASCIIEncoding.ASCII.GetBytes(data), 0, System.Text.ASCIIEncoding.ASCII.GetBytes(data).Length, Nothing, Nothing)
+            ' The write completes before this returns, so a failure reaches the handler below.
+            ws.Write(System.Text.ASCIIEncoding.ASCII.GetBytes(data), 0, System.Text.ASCIIEncoding.ASCII.GetBytes(data).Length)
 
         Catch ex As Exception
             MsgBox("Failed in tcp pool wrote data to the logfile:" & ex.Message)
@@ -122,8 +122,9 @@ ReTryInit:
     Public Sub WriteBytes(RawData As Byte())
 
         If _fileWriter IsNot Nothing Then
-            ' This bypasses the StreamWriter buffer, so text from earlier Write calls can reach
-            ' the printer after these bytes unless flushed first.
+            ' This bypasses the StreamWriter buffer, so text from earlier Write calls is
+            ' flushed first.
+            _fileWriter.Flush()
             _fileWriter.BaseStream.Write(RawData, 0, RawData.Length)
         End If
 
