@@ -10,7 +10,8 @@ Public Class addMts
     End Sub
 
     Private Sub addMts_Load(sender As Object, e As EventArgs) Handles Me.Load
-
+        ' Escape clicks the cancel button whichever control has focus.
+        CancelButton = Button2
     End Sub
 
     Private Sub addMts_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
