@@ -102,7 +102,11 @@ Public Class clsKodak
     ''' </summary>
     Public Function count(tm As String) As Int16
         Dim c As ecommerce = getorders()
-        Return c.records.Count
+        Dim n As Int16 = 0
+        For Each r In c.records
+            If Not r Is Nothing Then n += 1
+        Next
+        Return n
     End Function
     Public Function getorders(Optional deliverynumber As String = "") As Object
         Dim res = callserver("GET", "IO114DeliveryExtract", "{'Delivery':'" & deliverynumber & "'}")
@@ -230,7 +234,7 @@ Public Class clsKodak
                     rd.status = "Active"
                     cret.records(cret.records.Length - 1) = rd
                 Catch ex As Exception
-
+                    If cret.records.Length > 1 AndAlso cret.records(cret.records.Length - 1) Is Nothing Then ReDim Preserve cret.records(cret.records.Length - 2)
                 End Try
             Next
             Return cret
@@ -265,8 +269,8 @@ Public Class clsKodak
     Public Function updatetracking(orderid As String, tracking As String, carrier As String, method As String) As Object
         Dim pm As String = "{'id':'" + orderid + "','tracking':'" + tracking + "','carrier':'" + carrier + "','method':'" + method + "'}"
         Dim content = callserver("POST", "IO114DeliveryTracking", pm)
-        ' True is returned whatever the service replies, since callserver catches every exception
-        ' itself.
-        Return True
+        ' False is returned when no reply comes back, since callserver catches every exception
+        ' itself and then returns an empty string.
+        Return Not String.IsNullOrEmpty(CStr(content))
     End Function
 End Class
