@@ -813,9 +813,10 @@ Public Class product_options
     End Sub
 
     ''' <summary>
-    ''' This property has no DataMemberAttribute, so the data-contract serializer ignores it and it
-    ''' stays Nothing after deserialization.
+    ''' This property carries a DataMemberAttribute, so the data-contract serializer fills it
+    ''' during deserialization.
     ''' </summary>
+    <DataMemberAttribute()>
     Public Property options() As List(Of options)
         Get
             Return Me.optionsField
