@@ -54,7 +54,7 @@ Public Class dlgimportoldsettings
     End Sub
 
     Private Sub dlgimportoldsettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim userpath As String = "c:\users\" & My.User.Name.Split("\").GetValue(My.User.Name.Split("\").Length - 1) & "\appdata\local\zenverix_consulting\"
+        Dim userpath As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\zenverix_consulting\"
         Dim path As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\zenverix_consulting\"
         Dim match As String = ""
         Dim di As New IO.DirectoryInfo(userpath)
@@ -64,7 +64,7 @@ Public Class dlgimportoldsettings
         My.Settings.Save()
         ' Only folders starting with "panda" and version subfolders starting with "1.0" are
         ' searched.
-        Dim aryDirs As IO.DirectoryInfo() = di.GetDirectories("panda*")
+        Dim aryDirs As IO.DirectoryInfo() = If(di.Exists, di.GetDirectories("panda*"), New IO.DirectoryInfo() {})
         For Each dir As Object In aryDirs
             match += path & dir.Name
 
