@@ -55,7 +55,12 @@ Public Class ecommerce
         ''' from settings, not from itemdetails. The order id is written three times.
         ''' </summary>
         Public Function getcsv()
-            Return company & "," & attn & "," & address1 & "," & address2 & ",," & city & "," & state & ",""" & zip & """," & country & "," & email & "," & phone & "," & My.Settings.eLength & "," & My.Settings.eWidth & "," & My.Settings.eHeight & ",0," & My.Settings.eOzs & "," & orderid & ",," & My.Settings.eQty & "," & My.Settings.eValue & "," & My.Settings.eCoo & ",1," & orderid & "," & My.Settings.eDesc & "," & orderid & ",,,,"
+            Return csvfield(company) & "," & csvfield(attn) & "," & csvfield(address1) & "," & csvfield(address2) & ",," & csvfield(city) & "," & csvfield(state) & ",""" & zip & """," & csvfield(country) & "," & csvfield(email) & "," & csvfield(phone) & "," & My.Settings.eLength & "," & My.Settings.eWidth & "," & My.Settings.eHeight & ",0," & My.Settings.eOzs & "," & orderid & ",," & My.Settings.eQty & "," & My.Settings.eValue & "," & My.Settings.eCoo & ",1," & orderid & "," & My.Settings.eDesc & "," & orderid & ",,,,"
+        End Function
+        Private Shared Function csvfield(s As String) As String
+            If s Is Nothing Then Return ""
+            If s.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return s
+            Return """" & s.Replace("""", """""") & """"
         End Function
     End Class
     Public Class details
