@@ -77,7 +77,7 @@ Public Class editecommerce
         ' replaces that entry instead of adding a duplicate.
         Dim nms As String() = currentstore.Split("~")
         Dim cstores As JArray = allec(nms(0))
-        Dim carr As Integer = cstores.Count
+        Dim carr As Integer = If(cstores Is Nothing, 0, cstores.Count)
         For s As Integer = 0 To carr - 1
             Dim currentstore As JObject = cstores(s)
             If CStr(currentstore.Item("Name")) = nms(1) Then
@@ -224,8 +224,8 @@ Public Class editecommerce
 
         My.Settings.ecommerce = allec.ToString
         My.Settings.Save()
-        ' After this reset, another Save needs currentstore set again, because Split("") gives one
-        ' part and allec("") has no array.
+        ' After this reset, another Save finds no entry to replace, because allec("") has no
+        ' array.
         currentstore = ""
         edittype = ""
         MsgBox("Changes have been saved")
@@ -262,7 +262,7 @@ Public Class editecommerce
         ' form named frmecommerce is closed.
         Dim nms As String() = currentstore.Split("~")
         Dim cstores As JArray = allec(nms(0))
-        Dim carr As Integer = cstores.Count
+        Dim carr As Integer = If(cstores Is Nothing, 0, cstores.Count)
         For s As Integer = 0 To carr - 1
             Dim currentstore As JObject = cstores(s)
             If CStr(currentstore.Item("Name")) = nms(1) Then
@@ -320,11 +320,13 @@ Public Class editecommerce
             token = ebayauth.mytoken
             txtEbaySeller.Tag = ebayclass.getauttoken(token)
             ebayauth.Close()
+            ebayauth.Dispose()
             MsgBox("You are now connected to Ebay")
             Button2_Click(Nothing, Nothing)
         Else
             token = ebayauth.mytoken
             ebayauth.Close()
+            ebayauth.Dispose()
             ' On any result other than OK, whatever the dialog left in mytoken is shown as the
             ' message.
             MsgBox(token + vbCrLf + "Please try again")
