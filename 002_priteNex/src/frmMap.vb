@@ -88,9 +88,13 @@ Public Class frmMap
     End Sub
 
     ''' <summary>
-    ''' Writes every mapping back to the user's settings, saves them, then closes the form.
+    ''' When the lists were filled, writes every mapping back to the user's settings and saves them; then closes the form.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If My.Settings.sql_pull = "" OrElse ds Is Nothing Then
+            Me.Close()
+            Exit Sub
+        End If
         With My.Settings
             .map_packageid = cboPackageid.Text
             .map_add1 = cboAdd1.Text
