@@ -150,6 +150,10 @@ Public Class frmNewEcommerce
                 parm1.Add("Name", txtEbaySeller.Text)
                 ' The token comes from the Tag set by a successful Authorize in Button3_Click.
                 ' Save needs that step done first.
+                If txtEbaySeller.Tag Is Nothing Then
+                    MsgBox("Please authorize the Ebay account first")
+                    Exit Sub
+                End If
                 parm1.Add("Token", txtEbaySeller.Tag.ToString)
                 parm1.Add("lastcall", Now.AddDays(-1))
                 If bskt.GetValue("Ebay") Is Nothing Then
@@ -307,10 +311,12 @@ Public Class frmNewEcommerce
             txtEbaySeller.Tag = ebay.getauttoken(mycode)
 
             ebayauth.Close()
+            ebayauth.Dispose()
             MsgBox("You are now connected to Ebay")
         Else
             mycode = ebayauth.mytoken
             ebayauth.Close()
+            ebayauth.Dispose()
             ' On any result other than OK, whatever mytoken holds is shown to the user.
             MsgBox(mycode & vbNewLine & "Please try again")
         End If
