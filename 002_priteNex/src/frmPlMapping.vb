@@ -5,10 +5,16 @@ Public Class frmPlMapping
     ''' </summary>
     Public ds As System.Data.DataSet
 
+    Private mappingLoaded As Boolean
+
     ''' <summary>
     ''' Each box's shown text is stored as is, so a blank box saves an empty mapping.
     ''' </summary>
     Private Sub cndSave_Click(sender As Object, e As EventArgs) Handles cndSave.Click
+        If Not mappingLoaded Then
+            Me.Close()
+            Return
+        End If
         With My.Settings
             .map_PLDesc = cboPLDesc.Text
             .map_PLQty = cboPlQty.Text
@@ -90,6 +96,7 @@ Public Class frmPlMapping
                     cboplsku15.Text = .map_plsku15
                     cbopc_count.Text = .map_PLPieceCount
                 End With
+                mappingLoaded = True
             End If
         Else
             MsgBox("You need to set up a database connection in settings")
