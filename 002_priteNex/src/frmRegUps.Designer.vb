@@ -589,7 +589,7 @@ Partial Class frmRegUps
         '
         'txtupsPass
         '
-        Me.txtupsPass.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtupsPass.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
         Me.txtupsPass.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "upsPass", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.txtupsPass.Location = New System.Drawing.Point(295, 65)
         Me.txtupsPass.Name = "txtupsPass"
