@@ -585,7 +585,7 @@ Partial Class frmRegUpsDAP
         '
         'txtupsDapPass
         '
-        Me.txtupsDapPass.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtupsDapPass.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
         Me.txtupsDapPass.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "upsDapPass", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.txtupsDapPass.Location = New System.Drawing.Point(196, 76)
         Me.txtupsDapPass.Margin = New System.Windows.Forms.Padding(2)
