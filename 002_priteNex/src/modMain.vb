@@ -419,7 +419,7 @@ Module modMain
             ' An empty DSN name means a direct SqlClient connection built from the form fields.
             ' Otherwise ODBC is used.
             If myapp.txtDSNName.Text = "" Then
-                Dim myconn As New System.Data.SqlClient.SqlConnection
+                Using myconn As New System.Data.SqlClient.SqlConnection
                 myconn.ConnectionString = "workstation id=" & System.Environment.MachineName & ";packet size=4096;user id=""" & myapp.txtUserName.Text & """;password=" & myapp.txtPassword.Text & ";data source=""" & myapp.txtServerName.Text & """;persist security info=False"
                 myconn.Open()
                 ' The id becomes a quoted literal with single quotes doubled. For example, O'Brien
@@ -431,11 +431,12 @@ Module modMain
                 ' Only the first result set is returned.
                 _returned = ds.Tables(0)
                 DA.Dispose()
+                End Using
 
             Else
 
 
-                Dim myconn As New System.Data.Odbc.OdbcConnection
+                Using myconn As New System.Data.Odbc.OdbcConnection
 
                 If myapp.txtUserName.Text <> "" Then
                     myconn.ConnectionString = "DSN=" & myapp.txtDSNName.Text & ";Uid=" & myapp.txtUserName.Text & ";PWD=" & myapp.txtPassword.Text
@@ -452,6 +453,7 @@ Module modMain
                 DA.Fill(ds)
                 _returned = ds.Tables(0)
                 DA.Dispose()
+                End Using
 
             End If
             Return _returned
