@@ -177,6 +177,7 @@ Public Class veraCore
         odr.records(odr.records.Length - 1).orderdate = oDate
         odr.records(odr.records.Length - 1).address1 = orderstype.ShippingInformation(0).ShipToAddress1
         odr.records(odr.records.Length - 1).address2 = orderstype.ShippingInformation(0).ShipToAddress2
+        odr.records(odr.records.Length - 1).address3 = orderstype.ShippingInformation(0).ShipToAddress3
         odr.records(odr.records.Length - 1).city = orderstype.ShippingInformation(0).ShipToCity
         odr.records(odr.records.Length - 1).state = orderstype.ShippingInformation(0).ShipToState
         odr.records(odr.records.Length - 1).zip = orderstype.ShippingInformation(0).ShipToZip
@@ -204,7 +205,8 @@ Public Class veraCore
         tracks(0).ShippedPackageIdentifier = orderid
         ' Builds a yyyyMMddHHmmss stamp from local time with each part zero-padded. For example,
         ' month 3 and second 7 become "03" and "07", giving 14 characters for a four-digit year.
-        tracks(0).ShipDate = Now.Year & Now.Month.ToString.PadLeft(2, "0") & Now.Day.ToString.PadLeft(2, "0") & Now.Hour.ToString.PadLeft(2, "0") & Now.Minute.ToString.PadLeft(2, "0") & Now.Second.ToString.PadLeft(2, "0")
+        Dim shipNow As Date = Now
+        tracks(0).ShipDate = shipNow.Year & shipNow.Month.ToString.PadLeft(2, "0") & shipNow.Day.ToString.PadLeft(2, "0") & shipNow.Hour.ToString.PadLeft(2, "0") & shipNow.Minute.ToString.PadLeft(2, "0") & shipNow.Second.ToString.PadLeft(2, "0")
         ' The comparison is in upper case, so "ups" also matches. A Nothing carrier throws here.
         ' service is only read when the carrier is not UPS, and a Nothing service then throws too.
         If carrier.ToUpper = "UPS" Then
