@@ -17,9 +17,10 @@ Public Class volusion
 
     Private Function callserver(ByVal url As String) As XmlDocument
 
-        Dim wclient As WebClient = New WebClient
-
-        Dim content As String = System.Text.Encoding.ASCII.GetString(wclient.DownloadData(url))
+        Dim content As String
+        Using wclient As WebClient = New WebClient
+            content = System.Text.Encoding.UTF8.GetString(wclient.DownloadData(url))
+        End Using
 
         Dim doc As XmlDocument = New XmlDocument
         doc.LoadXml(content)
@@ -67,9 +68,9 @@ Public Class volusion
 
             Dim updateurl As String = trackingurl.Replace("@SITE", site).Replace("@USER", email).Replace("@PASS", password)
 
-            Dim updateClient As WebClient = New WebClient
-            updateClient.UploadData(updateurl, Encoding.UTF8.GetBytes(track))
-            updateClient.Dispose()
+            Using updateClient As WebClient = New WebClient
+                updateClient.UploadData(updateurl, Encoding.UTF8.GetBytes(track))
+            End Using
 
             Return True
 
