@@ -165,7 +165,7 @@ Public Class woocommerce
                 If legacy = False Then
                     For Each det In dp.line_items
                         Dim det2 As WooCommerceNET.WooCommerce.v2.OrderLineItem = det
-                        If Not details(0) Is Nothing Then
+                        If i >= details.Length Then
                             ReDim Preserve details(details.Length)
                         End If
                         details(i) = New ecommerce.details
@@ -198,7 +198,7 @@ Public Class woocommerce
                 Else
                     For Each det In dp.line_items
                         Dim det2 As WooCommerceNET.WooCommerce.Legacy.LineItem = det
-                        If Not details(0) Is Nothing Then
+                        If i >= details.Length Then
                             ReDim Preserve details(details.Length)
                         End If
                         details(i) = New ecommerce.details
@@ -334,7 +334,7 @@ Public Class woocommerce
             note.note = "order has shipped with tracking #" & tracking
             ' The note request is started but never waited on. Only the status update below is
             ' awaited, so the note may not be finished when this returns.
-            wc.UpdateOrderNote(orderid, 999, note, Nothing)
+            wc.PostOrderNote(orderid, note, Nothing)
             json = wc.UpdateOrder(orderid, order, Nothing)
             While Not json.IsCompleted And Not json.IsFaulted And Not json.IsCanceled
                 Application.DoEvents()
@@ -350,9 +350,10 @@ Public Class woocommerce
                 Application.DoEvents()
             End While
         End If
-        ' Debug.WriteLine and its argument run only when DEBUG is defined. A faulted update
-        ' therefore throws here only in such builds, and otherwise the method returns True.
-        Debug.WriteLine(json.Result)
+        ' Debug.WriteLine runs only when DEBUG is defined. Reading Result first makes a faulted
+        ' update throw here in every build, and otherwise the method returns True.
+        Dim result = json.Result
+        Debug.WriteLine(result)
         Return True
     End Function
 End Class

@@ -1,5 +1,5 @@
 ' Stands in for WooCommerceNET.WooCommerce.Legacy (the WooCommerceNET library is not served by NuGet
-' here): the legacy wc-api orders, order update and order note update that woocommerce.vb calls.
+' here): the legacy wc-api orders, order update and order note that woocommerce.vb calls.
 Namespace WooCommerce.Legacy
     Public Class WCObject
         Public ReadOnly Property API As RestAPI
@@ -18,9 +18,9 @@ Namespace WooCommerce.Legacy
             Return RestAPI.Run(Function() API.Send(Of Newtonsoft.Json.Linq.JToken)("PUT", "orders/" & id, New With {order}, parms).ToString())
         End Function
 
-        ''' <summary>PUT orders/{orderId}/notes/{noteId} with {"order_note": note}.</summary>
-        Public Function UpdateOrderNote(orderId As Integer, noteId As Integer, note As Order_Note, Optional parms As Dictionary(Of String, String) = Nothing) As Task(Of String)
-            Return RestAPI.Run(Function() API.Send(Of Newtonsoft.Json.Linq.JToken)("PUT", "orders/" & orderId & "/notes/" & noteId, New With {.order_note = note}, parms).ToString())
+        ''' <summary>POST orders/{orderId}/notes with {"order_note": note}.</summary>
+        Public Function PostOrderNote(orderId As Integer, note As Order_Note, Optional parms As Dictionary(Of String, String) = Nothing) As Task(Of String)
+            Return RestAPI.Run(Function() API.Send(Of Newtonsoft.Json.Linq.JToken)("POST", "orders/" & orderId & "/notes", New With {.order_note = note}, parms).ToString())
         End Function
     End Class
 

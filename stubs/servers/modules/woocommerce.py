@@ -1,7 +1,7 @@
 # Stands in for a WooCommerce store's REST API at the site address the user types: wp-json/wc/v2
 # (GET orders with status, per_page and page; GET/PUT orders/<id>; POST orders/<id>/notes) and the
-# legacy wc-api/v1-v3 (GET orders with status, filter[limit] and page; PUT orders/<id>; PUT
-# orders/<id>/notes/<note id>). Over https the consumer key and secret come as Basic credentials or
+# legacy wc-api/v1-v3 (GET orders with status, filter[limit] and page; PUT orders/<id>; POST
+# orders/<id>/notes). Over https the consumer key and secret come as Basic credentials or
 # as consumer_key/consumer_secret; over http as an OAuth 1.0a query (HMAC-SHA1 or HMAC-SHA256, key
 # secret&). Keys, orders (created age_hours before the request) and the notes added (the tracking
 # pushed) live in the run folder's woocommerce.json.
@@ -61,18 +61,13 @@ def handle(req):
                 o["status"] = change["status"]
             return reply(200, {"order": legacy_json(o)} if legacy else v2_json(o))
         notes = o.setdefault("notes", [])
-        if not legacy and req.method == "POST" and m.group(3) is None:
+        if req.method == "POST" and m.group(3) is None:
             d["next_note"] = d.get("next_note", 300) + 1
-            note = {"id": d["next_note"], "date_created": local_now(), "note": body.get("note", ""),
-                    "customer_note": bool(body.get("customer_note"))}
+            change = body.get("order_note", {}) if legacy else body
+            note = {"id": d["next_note"], "date_created": local_now(), "note": change.get("note", ""),
+                    "customer_note": bool(change.get("customer_note"))}
             notes.append(note)
-            return reply(201, note)
-        if legacy and req.method == "PUT" and m.group(3) is not None:
-            note = next((n for n in notes if n["id"] == int(m.group(3))), None)
-            if note is None:
-                return error(True, 404, "woocommerce_api_invalid_order_note_id", "Invalid order note ID")
-            note["note"] = body.get("order_note", {}).get("note", note["note"])
-            return reply(200, {"order_note": note})
+            return reply(201, {"order_note": note} if legacy else note)
     return error(legacy, 404, "rest_no_route", "No route was found matching the URL and request method")
 
 
