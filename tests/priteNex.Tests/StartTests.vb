@@ -20,6 +20,15 @@ Public Class StartTests
         UI.Run(Sub() shown.Close())
     End Sub
 
+    <Fact>
+    Public Sub ImportOldSettingsOpensWhenNoOlderSettingsAreFound()
+        Dim dlg As New dlgimportoldsettings
+        UI.Run(Sub() dlg.Show())
+        Assert.True(dlg.Visible)
+        Assert.Empty(dlg.ListView1.Items)
+        UI.Run(Sub() dlg.Close())
+    End Sub
+
     Private Shared Function AppMember(app As Object, name As String) As Object
         Return GetType(ApplicationServices.WindowsFormsApplicationBase).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app)
     End Function

@@ -66,6 +66,8 @@ Public Class StoresTests
         Dim listed = stores.lstOrders.Items.Cast(Of ListViewItem).Where(Function(i) i.Text = type).ToList()
         Assert.Equal(orders.Split(" "c).OrderBy(Function(id) id), listed.Select(Function(i) i.SubItems(1).Text).OrderBy(Function(id) id))
         Assert.All(listed, Sub(i) Assert.NotNull(New ecommerce().findorder(i.SubItems(1).Text)))
+        ' Names come through as the store sent them (Volusion's hold a letter outside ASCII).
+        Assert.DoesNotContain(listed, Function(i) i.SubItems(3).Text.Contains("?"))
 
         Dim r As ecommerce.record = listed(0).Tag
         UI.Run(Sub()
@@ -89,6 +91,56 @@ Public Class StoresTests
         Assert.NotEqual("", f.txtTracking.Text)
         Assert.Null(frmecommerce.currentorder)
         Assert.Equal(tracks, IO.File.ReadAllText(RunFile(file)).Contains(f.txtTracking.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ALegacyWooCommerceOrderKeepsItsItemsAndGetsTheTrackingNote()
+        ResetRunData("woocommerce.json")
+        Dim woo As New woocommerce With {.key = "ck_4b7e1f09c2d3a8e5", .secret = "cs_91d0a7f3e6b24c18", .site = "https://localhost/wc-api/v3"}
+        Dim r As ecommerce.record = Nothing
+        UI.Run(Sub() r = CType(woo.getorders(), ecommerce).records.First(Function(o) o.orderid = "727"))
+        Assert.Equal({"PRN-A4", "FRM-A4"}, r.itemdetails.Select(Function(d) d.sku))
+        UI.Run(Sub() Call New ecommerce().updatetracking(r, "1Z999AA10123456784", "UPS", "Ground"))
+        Assert.True(UI.WaitFor(Function() IO.File.ReadAllText(RunFile("woocommerce.json")).Contains("tracking #1Z999AA10123456784"), 5))
+    End Sub
+
+    <Fact>
+    Public Sub AStoreSavedByItsTestCanBeSavedAgain()
+        Dim f = Session.Main()
+        ResetRunData("kodak.json")
+        UI.Messages.Clear()
+        UI.Run(Sub()
+                   Dim stores = OpenStores(f, "{'Kodak':[{'Name':'Photo supplies','Site':'https://localhost','Key':'PARTNER_SHIP01','Secret':'kd-Partner-2291'}]}")
+                   stores.lstStores.Items(0).Selected = True
+                   stores.cmdEdit.PerformClick()
+                   Dim ed = CType(stores.pnlEdit.Controls(0), editecommerce)
+                   ed.cmdKodakTest.PerformClick()
+                   ed.Button2.PerformClick()
+               End Sub)
+        Assert.Equal(2, UI.Messages.Where(Function(m) m.Contains("Changes have been saved")).Count)
+        Assert.Single(JObject.Parse(My.Settings.ecommerce)("Kodak"))
+    End Sub
+
+    <Fact>
+    Public Sub AnEbayStoreIsNotSavedBeforeItsAccountIsAuthorized()
+        My.Settings.ecommerce = "{}"
+        UI.Messages.Clear()
+        UI.Run(Sub()
+                   Dim add As New frmNewEcommerce
+                   add.Show()
+                   add.TabControl1.SelectedIndex = 5
+                   add.txtEbaySeller.Text = "vintage_finds_22"
+                   add.Button5.PerformClick()
+                   add.Close()
+               End Sub)
+        Assert.Contains(UI.Messages, Function(m) m.Contains("Please authorize the Ebay account first"))
+        Assert.Equal("{}", My.Settings.ecommerce)
+    End Sub
+
+    <Fact>
+    Public Sub AnExportedOrderKeepsACommaInItsCompanyInOneColumn()
+        Dim r As New ecommerce.record With {.company = "Harbor Supply, Inc.", .attn = "Dan Brooks", .orderid = "3302"}
+        Assert.StartsWith("""Harbor Supply, Inc."",Dan Brooks,", r.getcsv())
     End Sub
 
     <Theory>
