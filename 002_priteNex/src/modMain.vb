@@ -420,17 +420,17 @@ Module modMain
             ' Otherwise ODBC is used.
             If myapp.txtDSNName.Text = "" Then
                 Using myconn As New System.Data.SqlClient.SqlConnection
-                myconn.ConnectionString = "workstation id=" & System.Environment.MachineName & ";packet size=4096;user id=""" & myapp.txtUserName.Text & """;password=" & myapp.txtPassword.Text & ";data source=""" & myapp.txtServerName.Text & """;persist security info=False"
-                myconn.Open()
-                ' The id becomes a quoted literal with single quotes doubled. For example, O'Brien
-                ' becomes 'O''Brien'.
-                Dim mycmd As New System.Data.SqlClient.SqlCommand(My.Settings.sql_PL.Replace("@ID", "'" & id.Replace("'", "''") & "'"), myconn)
-                Dim DA As New SqlClient.SqlDataAdapter(mycmd)
+                    myconn.ConnectionString = "workstation id=" & System.Environment.MachineName & ";packet size=4096;user id=""" & myapp.txtUserName.Text & """;password=" & myapp.txtPassword.Text & ";data source=""" & myapp.txtServerName.Text & """;persist security info=False"
+                    myconn.Open()
+                    ' The id becomes a quoted literal with single quotes doubled. For example, O'Brien
+                    ' becomes 'O''Brien'.
+                    Dim mycmd As New System.Data.SqlClient.SqlCommand(My.Settings.sql_PL.Replace("@ID", "'" & id.Replace("'", "''") & "'"), myconn)
+                    Dim DA As New SqlClient.SqlDataAdapter(mycmd)
 
-                DA.Fill(ds)
-                ' Only the first result set is returned.
-                _returned = ds.Tables(0)
-                DA.Dispose()
+                    DA.Fill(ds)
+                    ' Only the first result set is returned.
+                    _returned = ds.Tables(0)
+                    DA.Dispose()
                 End Using
 
             Else
@@ -438,21 +438,21 @@ Module modMain
 
                 Using myconn As New System.Data.Odbc.OdbcConnection
 
-                If myapp.txtUserName.Text <> "" Then
-                    myconn.ConnectionString = "DSN=" & myapp.txtDSNName.Text & ";Uid=" & myapp.txtUserName.Text & ";PWD=" & myapp.txtPassword.Text
-                Else
-                    myconn.ConnectionString = "DSN=" & myapp.txtDSNName.Text
-                End If
+                    If myapp.txtUserName.Text <> "" Then
+                        myconn.ConnectionString = "DSN=" & myapp.txtDSNName.Text & ";Uid=" & myapp.txtUserName.Text & ";PWD=" & myapp.txtPassword.Text
+                    Else
+                        myconn.ConnectionString = "DSN=" & myapp.txtDSNName.Text
+                    End If
 
-                myconn.Open()
-                ' Unlike the SqlClient branch, the id is not wrapped in quotes here.
-                Dim mys = My.Settings.sql_PL.Replace("@ID", id.Replace("'", "''"))
-                mys = mys.Replace("@ID", "1")
-                Dim mycmd As New Odbc.OdbcCommand(mys, myconn)
-                Dim DA As New Odbc.OdbcDataAdapter(mycmd)
-                DA.Fill(ds)
-                _returned = ds.Tables(0)
-                DA.Dispose()
+                    myconn.Open()
+                    ' Unlike the SqlClient branch, the id is not wrapped in quotes here.
+                    Dim mys = My.Settings.sql_PL.Replace("@ID", id.Replace("'", "''"))
+                    mys = mys.Replace("@ID", "1")
+                    Dim mycmd As New Odbc.OdbcCommand(mys, myconn)
+                    Dim DA As New Odbc.OdbcDataAdapter(mycmd)
+                    DA.Fill(ds)
+                    _returned = ds.Tables(0)
+                    DA.Dispose()
                 End Using
 
             End If
