@@ -42,14 +42,9 @@ Namespace ZebraLabels
                 ws1.Connect(server, 9100)
             End If
 
-            Try
-
-                If ws Is Nothing Then
-                    ws = ws1.GetStream
-                End If
-            Catch ex As Exception
-                Throw
-            End Try
+            If ws Is Nothing Then
+                ws = ws1.GetStream
+            End If
             ' The write completes before this returns, so a failure reaches the handler below.
             ws.Write(System.Text.ASCIIEncoding.ASCII.GetBytes(data), 0, System.Text.ASCIIEncoding.ASCII.GetBytes(data).Length)
 
