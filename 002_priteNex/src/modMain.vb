@@ -445,10 +445,13 @@ Module modMain
                     End If
 
                     myconn.Open()
-                    ' Unlike the SqlClient branch, the id is not wrapped in quotes here.
-                    Dim mys = My.Settings.sql_PL.Replace("@ID", id.Replace("'", "''"))
+                    ' The id goes in as an ODBC parameter (?), one for each @ID, quoted in the query or not.
+                    Dim mys = My.Settings.sql_PL.Replace("'@ID'", "?").Replace("@ID", "?")
                     mys = mys.Replace("@ID", "1")
                     Dim mycmd As New Odbc.OdbcCommand(mys, myconn)
+                    For i As Integer = 1 To (My.Settings.sql_PL.Length - My.Settings.sql_PL.Replace("@ID", "").Length) \ 3
+                        mycmd.Parameters.AddWithValue("@ID", id)
+                    Next
                     Dim DA As New Odbc.OdbcDataAdapter(mycmd)
                     DA.Fill(ds)
                     _returned = ds.Tables(0)

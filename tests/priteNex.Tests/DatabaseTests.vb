@@ -40,15 +40,20 @@ Public Class DatabaseTests
     <Fact>
     Public Sub PackingListDataHoldsTheLinesOfOnePackageAndAQuotedIdMatches()
         Dim f = Session.Main()
-        Dim plain As DataTable = Nothing, quoted As DataTable = Nothing
+        Dim plain As DataTable = Nothing, quoted As DataTable = Nothing, unquotedQuery As DataTable = Nothing
         UI.Run(Sub()
                    UseLocalDatabase(f)
                    plain = getplData("1001")
                    quoted = getplData("O'BRIEN-1003")
+                   ' A query that leaves @ID unquoted gets the id as a value too.
+                   f.txtsql_PL.Text = "select sku, description, quantity from orders where packageid = @ID order by line"
+                   unquotedQuery = getplData("O'BRIEN-1003")
                End Sub)
         Assert.True(plain IsNot Nothing, String.Join(" | ", UI.Messages))
         Assert.Equal(3, plain.Rows.Count)
         Assert.Equal(3, quoted.Rows.Count)
+        Assert.True(unquotedQuery IsNot Nothing, String.Join(" | ", UI.Messages))
+        Assert.Equal(3, unquotedQuery.Rows.Count)
         Assert.Equal({"sku", "description", "quantity"}, plain.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))
     End Sub
 
