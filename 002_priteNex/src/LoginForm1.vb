@@ -167,9 +167,9 @@ Public Class LoginForm1
             Dim wc As New System.Net.WebClient
 
             If Dir(Application.StartupPath & "\updater.exe") = "" Then
-                wc.DownloadFile("http://www.vendor-downloads.example/updater.exe", Application.StartupPath & "\updater.exe")
+                wc.DownloadFile("https://www.vendor-downloads.example/updater.exe", Application.StartupPath & "\updater.exe")
             End If
-            Shell(Application.StartupPath & "\updater.exe http://updates.postage-app.example/panda/" & Application.ExecutablePath.Replace(Application.StartupPath & "\", ""), AppWinStyle.NormalFocus)
+            Shell(Application.StartupPath & "\updater.exe https://updates.postage-app.example/panda/" & Application.ExecutablePath.Replace(Application.StartupPath & "\", ""), AppWinStyle.NormalFocus)
             System.Diagnostics.Process.GetCurrentProcess().Kill()
             Application.Exit()
 
