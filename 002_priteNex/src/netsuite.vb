@@ -89,6 +89,8 @@ Public Class netsuite
         basicRowBasic.dateCreated = columnDateField
         basicRowBasic.total = columnDoubleField
         basicRowBasic.entity = columnSelectField
+        basicRowBasic.shipCity = New SearchColumnStringField() {New SearchColumnStringField()}
+        basicRowBasic.status = New SearchColumnEnumSelectField() {New SearchColumnEnumSelectField()}
 
         search.basic = basic
         advsearch.criteria = search
@@ -116,6 +118,7 @@ Public Class netsuite
 
                     Dim trnRows = response1.searchRowList
                     Dim counter As Long = 0
+                    k = 0
                     Do While k < trnRows.Length
 nexitem:
                         Try
@@ -193,7 +196,7 @@ nexitem:
 
                             End Try
                             If Not r.status Is Nothing Then
-                                newmod.records(k) = r
+                                newmod.records(newmod.records.Length - 1) = r
                             End If
                             k += 1
                         Catch
@@ -208,7 +211,7 @@ nexitem:
                 Loop
 
             End If
-            Return newmod.records.Count - 1
+            Return newmod.records.Count(Function(x) x IsNot Nothing)
 
         Else
             Return 0
@@ -485,7 +488,7 @@ liatr:
                             Catch ex As Exception
 
                             End Try
-                            newmod.records(m) = r
+                            newmod.records(newmod.records.Length - 1) = r
 
                             m += 1
                         Catch
@@ -874,7 +877,7 @@ liatr:
 
             ' Keys are split on commas without trimming, so "12, 34" sends " 34" as the second id.
             Dim custKeysList() As String = custKeysValue.Split(",")
-            Dim custKeysArray(custKeysValue.Length - 1) As RecordRef
+            Dim custKeysArray(custKeysList.Length - 1) As RecordRef
             Dim i As Integer = 0
             For i = 0 To custKeysList.Length - 1
                 Dim custKey As New RecordRef
@@ -993,8 +996,8 @@ liatr:
     ''' Posts an item fulfilment for the sales order whose internal id is soInternalId. The line
     ''' selection comes from the open frmnsShip form and the package weight from myapp, so both have
     ''' to be open. If NetSuite rejects the initialize or the add, the tracking number goes to the
-    ''' clipboard and the user is told. Any exception instead ends in the outer Catch, which only
-    ''' writes to the console, so nothing is posted and the user sees nothing.
+    ''' clipboard and the user is told. Any exception instead ends in the outer Catch, which tells
+    ''' the user that nothing was posted.
     ''' </summary>
     Public Sub FulfillSalesOrder(ByVal soInternalId As String, tracking As String)
         'Assign
@@ -1122,7 +1125,7 @@ liatr:
                 Dim package As New ItemFulfillmentPackage()
                 ' Both text boxes are converted implicitly. Empty or non-numeric text throws here,
                 ' and the outer Catch ends the method before anything is posted or put on the
-                ' clipboard.
+                ' clipboard, with a message.
                 package.packageWeight = myapp.txtLbs.Text + (myapp.txtOzs.Text / 16)
                 package.packageWeightSpecified = True
                 package.packageTrackingNumber = tracking
@@ -1159,6 +1162,7 @@ liatr:
             End If
         Catch ex As Exception
             Console.WriteLine(ex.Message)
+            MsgBox("Tracking number could not be posted to netSuite:" & ex.Message & vbCrLf & "Please open this order in netsuite and apply the tracking number.")
         End Try
 
 
