@@ -60,9 +60,8 @@ Public Class clsKodak
                 l_content = wc.UploadString(l_url, parms)
                 Return l_content
             Catch webEx As WebException
-                ' On an HTTP error status, the error response body is read into l_content and
-                ' returned like a normal reply. Any other failure returns an empty string, so
-                ' callers always get a string back, never an exception.
+                ' On an HTTP error status, the status and headers are written to the console. The
+                ' WebException then reaches the caller, for an HTTP error as for a network failure.
                 If (webEx.Status = WebExceptionStatus.ProtocolError) Then
                     response = webEx.Response
                     Using response
@@ -89,10 +88,13 @@ Public Class clsKodak
                         End Try
                     End Using
                 End If
+                Throw
             Catch e As Exception
                 Console.WriteLine(e.Message)
             End Try
             Return l_content
+        Catch ex As WebException
+            Throw
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         End Try
@@ -269,8 +271,8 @@ Public Class clsKodak
     Public Function updatetracking(orderid As String, tracking As String, carrier As String, method As String) As Object
         Dim pm As String = "{'id':'" + orderid + "','tracking':'" + tracking + "','carrier':'" + carrier + "','method':'" + method + "'}"
         Dim content = callserver("POST", "IO114DeliveryTracking", pm)
-        ' False is returned when no reply comes back, since callserver catches every exception
-        ' itself and then returns an empty string.
+        ' An HTTP error or a network failure reaches the caller as a WebException; False is
+        ' returned when an empty reply comes back.
         Return Not String.IsNullOrEmpty(CStr(content))
     End Function
 End Class

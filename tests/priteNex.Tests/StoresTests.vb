@@ -149,7 +149,7 @@ Public Class StoresTests
     <InlineData("Shopify", "{'Name':'Mugs','Key':'shpat_wrong','Domain':'localhost','Pass':'','Secret':''}", "[API] Invalid API key or access token")>
     <InlineData("Volusion", "{'Name':'Soaps','Email':'owner@volusion-shop.example','Password':'wrong','Site':'localhost'}", "(403) Forbidden")>
     <InlineData("WooCommerce", "{'Name':'Prints','Site':'https://localhost','Key':'ck_4b7e1f09c2d3a8e5','Secret':'cs_wrong'}", "Consumer secret is invalid.")>
-    <InlineData("Kodak", "{'Name':'Photo supplies','Site':'https://localhost','Key':'PARTNER_SHIP01','Secret':'wrong'}", "Unexpected character encountered while parsing value: <")>
+    <InlineData("Kodak", "{'Name':'Photo supplies','Site':'https://localhost','Key':'PARTNER_SHIP01','Secret':'wrong'}", "(401) Unauthorized")>
     Public Sub AStoreWithAWrongKeyIsRefused(type As String, entry As String, refusal As String)
         Dim f = Session.Main()
         Dim store = JObject.Parse(entry)
