@@ -36,9 +36,9 @@ Public Class comscale
         Try
 
             RaiseEvent errmsg("Transmitting port:" + port + " baud:" + baud + " parity:" + parity + " databits:" + databits + " stopbits:" + stopbits)
-            ' A port is searched for only when none is held, and only the saved scale_Port name is
-            ' tried. A successful open is written back to the settings.
-            If comm Is Nothing Then
+            ' A port is searched for when none is held or the one held is closed, and only the
+            ' saved scale_Port name is tried. A successful open is written back to the settings.
+            If comm Is Nothing OrElse Not comm.IsOpen Then
 
                 ' Find the port if it no longer exists (Windows 10)
                 Dim portnames As String() = System.IO.Ports.SerialPort.GetPortNames()

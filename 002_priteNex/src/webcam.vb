@@ -323,7 +323,7 @@ Public Class webcam
         Y2 = background.G
         Z2 = background.B
 
-        If (((((x - X2) < tolerance) AndAlso ((y - Y2) < tolerance)) AndAlso ((z - Z2) < tolerance))) Then
+        If ((((Math.Abs(x - X2) < tolerance) AndAlso (Math.Abs(y - Y2) < tolerance)) AndAlso (Math.Abs(z - Z2) < tolerance))) Then
             Return True
         Else
             Return False
@@ -351,6 +351,8 @@ Public Class webcam
 
                     ctx = Color.Transparent
                     nimg.SetPixel(lcv2, lcv1, ctx)
+                Else
+                    nimg.SetPixel(lcv2, lcv1, ctemp)
                 End If
             Next
         Next
@@ -385,10 +387,14 @@ Public Class webcam
             Catch ex As Exception
                 Debug.WriteLine(ex.Message)
                 address.raw = "FAILED"
+                tess.Dispose()
                 Exit Sub
             End Try
 
-            If address.sname <> "" Then Exit Sub
+            If address.sname <> "" Then
+                tess.Dispose()
+                Exit Sub
+            End If
             address.sname = ""
             address.address = ""
             address.city = ""
@@ -850,7 +856,8 @@ Public Class webcam
             startButton.Hide()
             startcapturing()
             StopCameras()
-            address.raw = "Done"
+            ' A capture that failed leaves no picture.
+            address.raw = IIf(address.img Is Nothing, "FAILED", "Done")
         End If
     End Sub
 

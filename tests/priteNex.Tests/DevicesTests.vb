@@ -1,3 +1,5 @@
+Imports System.Drawing
+
 ''' <summary>
 ''' Weigh and Scan address on the main window, against the scale stand-in (stubs/scale: weight 263,
 ''' port /dev/ttyUSB9, with mono run under its LD_PRELOAD library) and the camera, imager and OCR
@@ -40,7 +42,7 @@ Public Class DevicesTests
     End Sub
 
     <Fact>
-    Public Sub WeighOnAPortThatIsNotThereSaysTheComPortIsClosed()
+    Public Sub WeighOnAPortThatIsNotThereSaysTheComPortIsClosedUntilTheScaleIsPluggedIn()
         Dim main = ShipPage()
         ' A listed port name with no device behind it, as an unplugged scale leaves it.
         Process.Start("ln", "-sfn /dev/pts/unplugged /dev/ttyUSB8").WaitForExit()
@@ -49,6 +51,14 @@ Public Class DevicesTests
                        UseScale("/dev/ttyUSB8")
                        main.cmdWeigh.PerformClick()
                        Assert.True(UI.WaitFor(Function() main.tsStatus.Text = "COM port is closed. Please select a COM port"), main.tsStatus.Text)
+                   End Sub)
+            ' The scale is plugged in under that name; the next Weigh reads it.
+            Process.Start("sh", "-c ""ln -sfn $(readlink /dev/ttyUSB9) /dev/ttyUSB8""").WaitForExit()
+            UI.Run(Sub()
+                       main.txtLbs.Text = ""
+                       main.cmdWeigh.PerformClick()
+                       Assert.True(UI.WaitFor(Function() main.txtLbs.Text <> ""), "no weight; status: " & main.tsStatus.Text)
+                       Assert.Equal("11", main.txtOzs.Text)
                    End Sub)
         Finally
             Process.Start("rm", "-f /dev/ttyUSB8").WaitForExit()
@@ -84,6 +94,20 @@ Public Class DevicesTests
                    Assert.Equal("Springfield", main.txtCity.Text)
                    Assert.Equal("IL", main.txtState.Text)
                    Assert.Equal("62704", main.txtZip.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CroppingClearsTheBackgroundAndKeepsADarkMark()
+        UI.Run(Sub()
+                   Dim img As New Bitmap(4, 4)
+                   Using g = Graphics.FromImage(img)
+                       g.Clear(Color.White)
+                   End Using
+                   img.SetPixel(2, 2, Color.Black)
+                   Dim cropped As Bitmap = New webcam().croptotopleft(img)
+                   Assert.Equal(0, cropped.GetPixel(0, 0).A)
+                   Assert.Equal(Color.Black.ToArgb, cropped.GetPixel(2, 2).ToArgb)
                End Sub)
     End Sub
 End Class
