@@ -79,6 +79,14 @@ Public Class ShipTests
     End Sub
 
     <Fact>
+    Public Sub TheSpoolerRouteTakesALabelAfterAnEarlierOneEnded()
+        Dim zp As New ZebraLabels.ZebraPrint With {.server = "labels"}
+        zp.Write("^XA^XZ")
+        zp.EndWrite()
+        zp.Write("^XA^XZ")
+    End Sub
+
+    <Fact>
     Public Sub RatesRequestCarriesTheKeysOfItsBranches()
         Dim f = Session.Main()
         Dim plain As JObject = Nothing, other As JObject = Nothing, from As JObject = Nothing

@@ -137,8 +137,8 @@ ReTryInit:
             _SafeFileHandle.Close()
             _SafeFileHandle.Dispose()
         Else
-            ' After this, Write on the non-share route needs a new instance.
-            zenverix = Nothing
+            ' A fresh helper serves the next Write on the non-share route.
+            zenverix = New zenverixPrint
         End If
     End Sub
 
