@@ -296,12 +296,13 @@ Public Class shopifyClient
     Public Function getAccessToken(Optional code As String = "TEMP_TOKEN")
         ' step2
         Dim url As String = "https://" + shopifysite + "/admin/oauth/access_token"
-        Dim params As String = "client_id=" + shopifykey + "&client_secret=" + shopifypass + "&code=" + code
-        Dim s As String = callshopify("POST", "/admin/oauth/access_token", params)
+        ' callshopify sends its body as JSON.
+        Dim params As String = New JObject(New JProperty("client_id", shopifykey), New JProperty("client_secret", shopifypass), New JProperty("code", code)).ToString
+        Dim s As String = callshopify("POST", "admin/oauth/access_token", params)
         Dim json As JObject = CType(Newtonsoft.Json.JsonConvert.DeserializeObject(s), JObject)
-        ' On success the token is stored in shopifytoken and returned. Otherwise "" is returned
-        ' and the stored token is unchanged.
-        If json("access_token") IsNot Nothing Then
+        ' On success the token is stored in shopifytoken and returned. Otherwise, with no reply
+        ' too, "" is returned and the stored token is unchanged.
+        If json IsNot Nothing AndAlso json("access_token") IsNot Nothing Then
             shopifytoken = json("access_token").ToString
             Return json("access_token").ToString
         Else
