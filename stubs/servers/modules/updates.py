@@ -1,5 +1,5 @@
 # Stands in for the program's update host: http://updates.postage-app.example/panda/currentversion.txt
-# (the newest version's number) and http://www.vendor-downloads.example/updater.exe. Serves the files
+# (the newest version's number) and https://www.vendor-downloads.example/updater.exe. Serves the files
 # kept in the run folder's updates/ and downloads/ folders.
 import os
 
