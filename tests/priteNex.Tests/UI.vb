@@ -23,7 +23,16 @@ Public Module UI
                                     ctx = New WindowsFormsSynchronizationContext()
                                     Attend()
                                     ready.Set()
-                                    Application.Run()
+                                    ' Mono at times throws from a message for a window that is
+                                    ' already gone; the loop goes on, so the run is not ended by it.
+                                    Do
+                                        Try
+                                            Application.Run()
+                                            Exit Do
+                                        Catch ex As ArgumentException
+                                            Console.WriteLine(ex.Message)
+                                        End Try
+                                    Loop
                                 End Sub)
             t.SetApartmentState(ApartmentState.STA)
             t.IsBackground = True
