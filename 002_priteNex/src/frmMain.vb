@@ -275,11 +275,8 @@ Public Class frmMain
                 End Using
             Else
                 Using conn As New Odbc.OdbcConnection("DSN=" & txtDSNName.Text & IIf(txtUserName.Text <> "", ";Uid=" & txtUserName.Text & ";PWD=" & txtPassword.Text, ""))
-                    ' ODBC parameters are positional: each @ID becomes a ? with the same value.
                     Dim cmd As New Odbc.OdbcCommand(My.Settings.sql_pull.Replace("@ID", "?"), conn)
-                    For i As Integer = 1 To (My.Settings.sql_pull.Length - My.Settings.sql_pull.Replace("@ID", "").Length) \ 3
-                        cmd.Parameters.AddWithValue("@ID" & i, id)
-                    Next
+                    addidparams(cmd, My.Settings.sql_pull, id)
                     Dim da As New Odbc.OdbcDataAdapter(cmd)
                     da.Fill(ds)
                 End Using

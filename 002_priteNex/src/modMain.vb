@@ -411,6 +411,15 @@ Module modMain
 
         Return address
     End Function
+    ''' <summary>
+    ''' ODBC parameters are positional: gives the command one parameter holding id for each @ID
+    ''' in sql, whose @IDs the command text holds as ?.
+    ''' </summary>
+    Public Sub addidparams(cmd As Odbc.OdbcCommand, sql As String, id As String)
+        For i As Integer = 1 To (sql.Length - sql.Replace("@ID", "").Length) \ 3
+            cmd.Parameters.AddWithValue("@ID" & i, id)
+        Next
+    End Sub
     Public Function getplData(ByVal id As String) As DataTable
 
         Try
@@ -449,9 +458,7 @@ Module modMain
                     Dim mys = My.Settings.sql_PL.Replace("'@ID'", "?").Replace("@ID", "?")
                     mys = mys.Replace("@ID", "1")
                     Dim mycmd As New Odbc.OdbcCommand(mys, myconn)
-                    For i As Integer = 1 To (My.Settings.sql_PL.Length - My.Settings.sql_PL.Replace("@ID", "").Length) \ 3
-                        mycmd.Parameters.AddWithValue("@ID", id)
-                    Next
+                    addidparams(mycmd, My.Settings.sql_PL, id)
                     Dim DA As New Odbc.OdbcDataAdapter(mycmd)
                     DA.Fill(ds)
                     _returned = ds.Tables(0)
